@@ -12,6 +12,8 @@ Public Class Form1
         'Abrir o diálogo para o utilizador escolher as definições de impressão
         If PrintDialog1.ShowDialog() = DialogResult.OK Then
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
+            ' Mono's previews leave their own controller on the document: print to the printer.
+            PrintDocument1.PrintController = New StandardPrintController()
             'Imprimir o que foi desenhado no objeto PrintDocument1
             PrintDocument1.Print()
         End If
@@ -27,7 +29,9 @@ Public Class Form1
     'Evento chamado quando a impressão termina
     Private Sub PrintDocument1_EndPrint(sender As Object, e As PrintEventArgs) Handles PrintDocument1.EndPrint
         ' Previews also raise EndPrint, so this message appears after each preview as well.
-        MsgBox("Impressão finalizada.")
+        ' Shown once the job has returned: a modal box inside EndPrint lets Mono's preview
+        ' repaint and start the job again, which leaves the preview blank.
+        BeginInvoke(Sub() MsgBox("Impressão finalizada."))
     End Sub
 
 
@@ -59,6 +63,9 @@ Public Class Form1
         ' I.
         ' Primeira forma de fazer uma visualização.
 
+        ' The previous job may have left its preview controller on the document under Mono:
+        ' the preview only sets its own over a plain controller.
+        PrintDocument1.PrintController = New StandardPrintController()
         'Associar o componente de Preview ao Printdocument
         PrintPreviewDialog1.Document = PrintDocument1
         'Visualizar
@@ -73,7 +80,8 @@ Public Class Form1
         'Mostrar o formulário 
         Dim objFormulario As New Form2
         ' The preview runs the same BeginPrint and PrintPage handlers, so it shows the same two
-        ' pages.
+        ' pages; under Mono it sets its own controller only over a plain one.
+        PrintDocument1.PrintController = New StandardPrintController()
         objFormulario.PrintPreviewControl1.Document = PrintDocument1
         ' Shown modeless, so each click opens another window.
         objFormulario.Show()
