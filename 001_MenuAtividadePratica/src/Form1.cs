@@ -1,16 +1,11 @@
-using System.Collections.Generic;
 using System.ComponentModel;
 using System.Diagnostics;
 using System.Drawing;
-using Microsoft.VisualBasic;
-using System.Drawing.Printing;
-using System.IO;
 using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 
 namespace Menu_AtividadePratica
 {
-    [Microsoft.VisualBasic.CompilerServices.DesignerGenerated]
     public class Form1 : Form
     {
         public Form1() => InitializeComponent();
