@@ -41,17 +41,15 @@ Public Class Form1
         intNumeroPagina = intNumeroPagina + 1
 
         'Verificar qual é a página
-        Select Case intNumeroPagina - 1
-            ' The counter is incremented before this test, so the first page is case 0 and the
-            ' second is case 1.
-            Case 0
+        Select Case intNumeroPagina
+            Case 1
                 ' Units are hundredths of an inch, so this is a 5-inch square 2 inches from the
                 ' origin.
                 e.Graphics.FillRectangle(Brushes.Red, New Rectangle(200, 200, 500, 500))
                 ' True makes PrintPage fire again; False on the second page ends the job at two
                 ' pages.
                 e.HasMorePages = True 'Diz ao objeto PrintDocument1 que existem mais páginas para imprimir
-            Case 1
+            Case 2
                 e.Graphics.FillRectangle(Brushes.Blue, New Rectangle(200, 200, 500, 500))
                 e.HasMorePages = False 'Indica que não existem mais páginas
         End Select
